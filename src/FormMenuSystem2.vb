@@ -123,12 +123,12 @@ Public Class FormMenuSystem2
 
         If InStr(b.LinkTo, "://", CompareMethod.Text) <> 0 Then txtLink.Text = b.LinkTo
 
-        If UCase(Strings.Right(b.LinkTo, 3)) = "PAG" Then
+        If UCase(Microsoft.VisualBasic.Right(b.LinkTo, 3)) = "PAG" Then
             txtLink.Text = b.LinkTo
         End If
 
-        If UCase(Strings.Right(b.LinkTo, 3)) = "EXE" Then txtLink.Text = b.LinkTo
-        If UCase(Strings.Right(b.LinkTo, 3)) = "COM" Then txtLink.Text = b.LinkTo
+        If UCase(Microsoft.VisualBasic.Right(b.LinkTo, 3)) = "EXE" Then txtLink.Text = b.LinkTo
+        If UCase(Microsoft.VisualBasic.Right(b.LinkTo, 3)) = "COM" Then txtLink.Text = b.LinkTo
 
         Dim gid() As Integer
         Dim gtitles() As String
