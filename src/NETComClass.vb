@@ -55,6 +55,81 @@ Public Class NETComClass
         Set(value As String)
         End Set
     End Property
+    <RefreshProperties(RefreshProperties.All)>
+    Public Property FrameStyle() As Integer
+        Get
+            Return m_object.frameStyle
+        End Get
+        Set(value As Integer)
+            m_object.frameStyle = value
+        End Set
+    End Property
+    Public Property FrameColor() As String
+        Get
+            Return m_object.frameColor
+        End Get
+        Set(value As String)
+            m_object.frameColor = value
+        End Set
+    End Property
+    Public Property FrameWidth() As Integer
+        Get
+            Return m_object.frameWidth
+        End Get
+        Set(value As Integer)
+            m_object.frameWidth = value
+        End Set
+    End Property
+    <RefreshProperties(RefreshProperties.All)>
+    Public Property SizingRoot() As Integer
+        Get
+            Return m_object.sizingRoot
+        End Get
+        Set(value As Integer)
+            m_object.sizingRoot = value
+        End Set
+    End Property
+    Public Property DimRootWidth() As Integer
+        Get
+            Return m_object.dimRootWidth
+        End Get
+        Set(value As Integer)
+            m_object.dimRootWidth = value
+        End Set
+    End Property
+    Public Property DimRootHeight() As Integer
+        Get
+            Return m_object.dimRootHeight
+        End Get
+        Set(value As Integer)
+            m_object.dimRootHeight = value
+        End Set
+    End Property
+    <RefreshProperties(RefreshProperties.All)>
+    Public Property SizingSub() As Integer
+        Get
+            Return m_object.sizingSub
+        End Get
+        Set(value As Integer)
+            m_object.sizingSub = value
+        End Set
+    End Property
+    Public Property DimSubWidth() As Integer
+        Get
+            Return m_object.dimSubWidth
+        End Get
+        Set(value As Integer)
+            m_object.dimSubWidth = value
+        End Set
+    End Property
+    Public Property DimSubHeight() As Integer
+        Get
+            Return m_object.dimSubHeight
+        End Get
+        Set(value As Integer)
+            m_object.dimSubHeight = value
+        End Set
+    End Property
 
 #End Region
 

@@ -253,6 +253,7 @@ Public Class TabMenuSystem
 
 
     Private Sub UcItemEditor1_NeedsRefresh() Handles UcItemEditor1.NeedsRefresh
+        UpdateMenuElement()
         m_kernel.ReflectSizeChange(m_menusystem.ObjectName)
     End Sub
 

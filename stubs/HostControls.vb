@@ -117,17 +117,36 @@ Namespace LMWebCreatorKernelRes9
     Public Class UCLibColorCombo
         Inherits UserControl
 
-        Private ReadOnly txtColor As New TextBox With {.Dock = DockStyle.Fill}
+        Private ReadOnly txtColor As New TextBox With {.Anchor = AnchorStyles.Left Or AnchorStyles.Right Or AnchorStyles.Top}
+        Private ReadOnly lblColor As New Label With {.Text = "Colour", .AutoSize = True, .Top = 3}
         Public Property CheckBoxTrans As Boolean
-        Public Property ComboOffsetX As Integer
         Public Property HideTrans As Boolean
-        Public Property LabelOffsetX As Integer
         Public Property NoPalette As Boolean
         Public Property TransText As String
 
         Public Sub New()
+            Controls.Add(lblColor)
             Controls.Add(txtColor)
         End Sub
+
+        ' Where the caption and the colour box start.
+        Public Property LabelOffsetX As Integer
+            Get
+                Return lblColor.Left
+            End Get
+            Set(ByVal value As Integer)
+                lblColor.Left = value
+            End Set
+        End Property
+
+        Public Property ComboOffsetX As Integer
+            Get
+                Return txtColor.Left
+            End Get
+            Set(ByVal value As Integer)
+                txtColor.SetBounds(value, 0, Math.Max(20, Width - value), 20)
+            End Set
+        End Property
 
         Public Sub Init(ByVal kernel As CLMKernel)
         End Sub

@@ -66,10 +66,13 @@ End Namespace
 Namespace LMUtilCOM9
     ' Stand-in for the host program's library LMUtilCOM9.
     Public Class CLMUtil
-        ''' <summary>A relative path is joined to base; an absolute one stays as it is.</summary>
+        ''' <summary>
+        ''' A relative path is joined to base, an absolute one stays; either way in this system's
+        ''' separators, so that the file functions and the image loaders both find it.
+        ''' </summary>
         Public Function FileToAbsolutePath(ByVal base As String, ByVal path As String) As String
-            If IO.Path.IsPathRooted(path) OrElse (path.Length > 1 AndAlso path(1) = ":"c) Then Return path
-            Return base & path
+            If Not IO.Path.IsPathRooted(path) Then path = base & path
+            Return path.Replace("\"c, IO.Path.DirectorySeparatorChar)
         End Function
     End Class
 End Namespace

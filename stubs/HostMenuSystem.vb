@@ -165,7 +165,7 @@ Namespace LMHypMenuSystemWRP9
         Public lfHeight As Integer = -12
         Public lfWidth, lfEscapement, lfOrientation, lfWeight As Integer
         Public lfItalic, lfUnderline, lfStrikeOut, lfCharSet, lfOutPrecision, lfClipPrecision, lfQuality, lfPitchAndFamily As Byte
-        Public lfFaceName As String = "Arial"
+        Public lfFaceName As String = SystemFonts.DefaultFont.FontFamily.Name
         Public alignment As Integer
         Public textColor As String = "#000000"
         Public backColor As String = "#FFFFFF"
