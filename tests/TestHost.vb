@@ -61,13 +61,13 @@ Public Module TestHost
         Return tab
     End Function
 
-    ''' <summary>Runs action on the next shown form of type T, from inside its modal loop.</summary>
+    ''' <summary>Runs action on the next form of type T once the desktop has activated it, from inside its modal loop.</summary>
     Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T), Optional ByVal typeName As String = Nothing)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms
-                    If TypeOf f Is T AndAlso f.Visible AndAlso (typeName Is Nothing OrElse f.GetType().Name.Contains(typeName)) Then
+                    If TypeOf f Is T AndAlso f Is Form.ActiveForm AndAlso (typeName Is Nothing OrElse f.GetType().Name.Contains(typeName)) Then
                         timer.Stop()
                         timer.Dispose()
                         action(CType(f, T))
