@@ -41,6 +41,13 @@ Module ExampleHost
                 Dim plugin As Object = CreateObject("LMWebCreatorMenuSystemRes9.NETComClass")
                 Dim ok As Boolean = plugin.ModifyDialog(menusystem, "en-US")
                 lblResult.Text = "ModifyDialog returned " & ok & "; the menu has " & menusystem.Items.Count & " top-level items."
+                If ok Then
+                    ' The host shows the modified menu system again.
+                    tab.Dispose()
+                    tab = New LMWebCreatorMenuSystemRes9.TabMenuSystem(menusystem, "en-US") With {.Dock = DockStyle.Fill}
+                    main.Controls.Add(tab)
+                    tab.SendToBack()
+                End If
             End Sub
         Application.Run(main)
     End Sub
