@@ -12,7 +12,7 @@ case "$1" in
     runner=$(ls -d ~/.nuget/packages/nunit.consolerunner/3.22.0/tools)
     cd tests/bin/Debug/net48
     # A window manager activates the windows, as a desktop does.
-    xvfb-run -a -s "-screen 0 1280x1024x24" sh -c "openbox & sleep 1; mono '$runner/nunit3-console.exe' Tests.dll --inprocess --noheader"
+    xvfb-run -a -s "-screen 0 1280x1024x24" sh -c "openbox & sleep 2; timeout 900 mono '$runner/nunit3-console.exe' Tests.dll --inprocess --noheader"
     ;;
   example)
     cd example/bin/Debug/net48 && exec mono ExampleHost.exe

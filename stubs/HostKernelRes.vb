@@ -5,7 +5,6 @@ Imports LMHypKernelWrp9
 Namespace LMWebCreatorKernelRes9
 
     Public Class CLink
-        Public Property LinkTo As String = ""
     End Class
 
     Public Module VBHelpers

@@ -64,10 +64,14 @@ Public Module TestHost
     ''' <summary>Runs action on the next form of type T once the desktop has activated it, from inside its modal loop.</summary>
     Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T), Optional ByVal typeName As String = Nothing)
         Dim timer As New Timer With {.Interval = 50}
+        Dim activeTicks As Integer = 0
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms
                     If TypeOf f Is T AndAlso f Is Form.ActiveForm AndAlso (typeName Is Nothing OrElse f.GetType().Name.Contains(typeName)) Then
+                        ' Active on two ticks running: its activation has been handled.
+                        activeTicks += 1
+                        If activeTicks < 2 Then Exit For
                         timer.Stop()
                         timer.Dispose()
                         action(CType(f, T))
