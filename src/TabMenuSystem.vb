@@ -108,13 +108,13 @@ Public Class TabMenuSystem
         If InStr(b.LinkTo, "://", CompareMethod.Text) <> 0 Then
             txtLink.Text = b.LinkTo
         End If
-        If UCase(Mid$(b.LinkTo, Len(b.LinkTo) - 3, 3)) = "PAG" Then
+        If UCase(Mid$(b.LinkTo, Len(b.LinkTo) - 2, 3)) = "PAG" Then
             txtLink.Text = b.LinkTo
         End If
-        If UCase(Mid$(b.LinkTo, Len(b.LinkTo) - 3, 3)) = "EXE" Then
+        If UCase(Mid$(b.LinkTo, Len(b.LinkTo) - 2, 3)) = "EXE" Then
             txtLink.Text = b.LinkTo
         End If
-        If UCase(Mid$(b.LinkTo, Len(b.LinkTo) - 3, 3)) = "COM" Then
+        If UCase(Mid$(b.LinkTo, Len(b.LinkTo) - 2, 3)) = "COM" Then
             txtLink.Text = b.LinkTo
         End If
 

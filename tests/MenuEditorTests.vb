@@ -74,6 +74,7 @@ Public Class MenuEditorTests
             {"GADGET : Weather", Item("Gadget", "GADGET", "")},
             {"page.pag#ANCHOR_top", Item("Anchor", "page.pag", "#ANCHOR_top")},
             {"other.txt", Item("Raw", "other.txt", "")},
+            {"a.b", Item("Short", "a.b", "")},
             {"", Item("Empty", "", "")}}
         cases("GADGET : Weather").branch.GadgetID = 7
         m.Items.AddRange(cases.Values)
