@@ -38,9 +38,8 @@ Public Class LibraryTests
 
     <Test>
     Public Sub TheDialogListsTheLibraryAndLoadsTheChoice()
-        Dim m As CLMMenuSystem = NewMenu()
-        Dim k As CLMKernel = Nothing
-        m.GetKernel(k)
+        Dim k As CLMKernel = NewKernel()
+        Dim m As CLMMenuSystem = NewMenu(k)
         k.RegKeyBase = "Software\MenuSystemTests\"
         m.LoadTemplate(LibraryPath("Lib\blue.lmt"))
         Dim f As New FormMenuSystem2(m, "en-US")

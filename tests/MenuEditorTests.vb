@@ -92,9 +92,8 @@ Public Class MenuEditorTests
 
     <Test>
     Public Sub TheTabAddsAndDeletesItemsAtOnceAndTellsTheHost()
-        Dim m As CLMMenuSystem = NewMenu()
-        Dim k As CLMKernel = Nothing
-        m.GetKernel(k)
+        Dim k As CLMKernel = NewKernel()
+        Dim m As CLMMenuSystem = NewMenu(k)
         Dim tab As TabMenuSystem = ShowTab(m)
 
         SelectNode(tab.UcItemEditor1, "<Add an item>", "Products")
@@ -128,9 +127,8 @@ Public Class MenuEditorTests
 
     <Test>
     Public Sub TheTabCommitsARenameAtOnceWithAnUndoStep()
-        Dim m As CLMMenuSystem = NewMenu()
-        Dim k As CLMKernel = Nothing
-        m.GetKernel(k)
+        Dim k As CLMKernel = NewKernel()
+        Dim m As CLMMenuSystem = NewMenu(k)
         Dim tab As TabMenuSystem = ShowTab(m)
         SelectNode(tab.UcItemEditor1, "Contact")
         k.Calls.Clear()

@@ -20,10 +20,9 @@ Public Class TemplateTests
 
     <Test>
     Public Sub TheFontSizeShowsInPointsAndIsStoredBackAsAHeight()
-        Dim m As CLMMenuSystem = NewMenu()
+        Dim k As CLMKernel = NewKernel()
+        Dim m As CLMMenuSystem = NewMenu(k)
         LoadLibraryTemplate(m, "L0.N.lfHeight=-16")
-        Dim k As CLMKernel = Nothing
-        m.GetKernel(k)
         Dim t As CLMMenuTemplate = TemplateOf(m)
 
         Dim f As New FormMenuTemplate(t, k)
@@ -77,10 +76,9 @@ Public Class TemplateTests
 
     <Test>
     Public Sub TheTabSavesACustomizedTemplateAndTellsTheHost()
-        Dim m As CLMMenuSystem = NewMenu()
+        Dim k As CLMKernel = NewKernel()
+        Dim m As CLMMenuSystem = NewMenu(k)
         LoadLibraryTemplate(m)
-        Dim k As CLMKernel = Nothing
-        m.GetKernel(k)
         Dim tab As TabMenuSystem = ShowTab(m)
         WhenShown(Of FormMenuTemplate)(Sub(e) e.ButOK.PerformClick())
         tab.butCustomizeTemplate.PerformClick()
@@ -92,10 +90,9 @@ Public Class TemplateTests
 
     <Test>
     Public Sub TheTemplateEditorsRules()
-        Dim m As CLMMenuSystem = NewMenu()
+        Dim k As CLMKernel = NewKernel()
+        Dim m As CLMMenuSystem = NewMenu(k)
         LoadLibraryTemplate(m, "L0.sizing=albPropertyItemSizing_Variable" & vbLf & "L1.sizing=albPropertyItemSizing_Fixed")
-        Dim k As CLMKernel = Nothing
-        m.GetKernel(k)
         Dim t As CLMMenuTemplate = TemplateOf(m)
         Dim f As New FormMenuTemplate(t, k)
         f.Show()
@@ -140,12 +137,11 @@ Public Class TemplateTests
 
     <Test>
     Public Sub TheItemStylesRules()
-        Dim m As CLMMenuSystem = NewMenu()
+        Dim k As CLMKernel = NewKernel()
+        Dim m As CLMMenuSystem = NewMenu(k)
         LoadLibraryTemplate(m, "L0.N.image0=back.png" & vbLf & "L0.N.image1=first.png" & vbLf & "L0.N.mask0.0=m1.png|s1.png" & vbLf & "L0.N.mask0.1=m2.png|s2.png" &
                             vbLf & "L0.R.lfHeight=-20" & vbLf & "L0.R.textColor=#FF0000" & vbLf & "L0.R.backColor=#00FF00" & vbLf & "L0.R.borderWidth=3" &
                             vbLf & "L1.N.image0=back.png" & vbLf & "L1.N.image1=first.png" & vbLf & "L1.N.image2=last.png" & vbLf & "L1.N.mask2.0=m3.png|s3.png")
-        Dim k As CLMKernel = Nothing
-        m.GetKernel(k)
         Dim t As CLMMenuTemplate = TemplateOf(m)
         Dim f As New FormMenuTemplate(t, k)
         f.Show()
