@@ -40,7 +40,6 @@ Namespace LMHypMenuSystemWRP9
 
         Public Sub New(ByVal kernel As CLMKernel)
             m_kernel = kernel
-            m_template.AllocNew()
         End Sub
 
         Public Sub GetKernel(ByRef kernel As CLMKernel)
