@@ -105,6 +105,7 @@ Public Class FormMenuSystem2
             m_menusystem.LoadTemplate(lfrm.selectedTemplate.Filename)
             txtTemplate.Text = m_template.TemplateName
         End If
+        lfrm.Dispose()
     End Sub
 
     ''' <summary>
@@ -221,6 +222,7 @@ Public Class FormMenuSystem2
 
             End If
         End With
+        f.Dispose()
     End Sub
 
     Private Sub butCustomize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCustomize.Click
@@ -282,11 +284,12 @@ Public Class FormMenuSystem2
 
         Try
             ' The scroll position is read before the scrollbars are readjusted and written back
-            ' after. The Try swallows any failure so resizing never throws.
+            ' after, negated: it reads as negative offsets and is set as positive ones. The Try
+            ' swallows any failure so resizing never throws.
             Dim lptStart As Point
             lptStart = SplitContainer1.Panel1.AutoScrollPosition
             UcItemEditor1.ReajustScrollbars()
-            SplitContainer1.Panel1.AutoScrollPosition = lptStart
+            SplitContainer1.Panel1.AutoScrollPosition = New Point(-lptStart.X, -lptStart.Y)
         Catch
         End Try
     End Sub

@@ -132,6 +132,14 @@ Public Class FormMenuTemplate
     End Sub
 
     Private Sub ButOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButOK.Click
+        ' A number field that holds no number is refused before anything is written.
+        For Each field As Control In {txtOffsetX, txtOffsetY, txtFixedWidthTop, txtFixedHeightTop, txtWidthTop, txtFixedWidthSub, txtFixedHeightSub, txtWidthSub}
+            If Not UCItemStyle.CheckNumber(field) Then Exit Sub
+        Next
+        For Each style As UCItemStyle In {UCItemStyleTopNormal, UCItemStyleTopRollover, UCItemStyleSubNormal, UCItemStyleSubRollover}
+            If Not style.CheckNumbers() Then Exit Sub
+        Next
+
         'Général
         'Orientation
         If radHorz.Checked Then

@@ -111,6 +111,8 @@ Public Class FormSelectMenu
         Dim read_pass
         Dim remove_pass
         Dim reader As System.IO.StreamReader
+        ' A missing file, such as Lib\default.lml when there is no Lib folder, gives no templates.
+        If Not System.IO.File.Exists(libfilename) Then Exit Sub
         reader = New System.IO.StreamReader(libfilename, System.Text.Encoding.UTF8)
 
         Try
@@ -303,6 +305,7 @@ Public Class FormSelectMenu
             myKey.SetValue("X", Me.Location.X)
             myKey.SetValue("Y", Me.Location.Y)
         End If
+        myKey.Close()
 
     End Function
     Public Function LoadWindowState()
@@ -339,6 +342,7 @@ Public Class FormSelectMenu
             CType(myKey.GetValue("Y", Me.Location.Y), Integer))
         Me.WindowState = CType(myKey.GetValue("WindowState", _
                 FormWindowState.Normal), Integer)
+        myKey.Close()
         m_loadingReg = False
     End Function
 

@@ -387,6 +387,7 @@ True)
     ' on a le droit d'utiliser des sub au lieu de function !
     Public Function SetObject(ByRef obj As Object) As Boolean
         SetObjectBase(obj)
+        Return True
     End Function
     Public Overrides Sub Init(_kernel As Object, _propertygrid As PropertyGrid)
         MyBase.Init(_kernel, _propertygrid)

@@ -78,6 +78,7 @@ Public Class TabMenuSystem
             txtTemplate.Text = m_template.TemplateName
             m_kernel.ReflectPropertyChange(m_menusystem.ObjectName)
         End If
+        frmSelTemplate.Dispose()
 
     End Sub
 
@@ -108,13 +109,13 @@ Public Class TabMenuSystem
         If InStr(b.LinkTo, "://", CompareMethod.Text) <> 0 Then
             txtLink.Text = b.LinkTo
         End If
-        If UCase(Mid$(b.LinkTo, Len(b.LinkTo) - 2, 3)) = "PAG" Then
+        If UCase(Microsoft.VisualBasic.Right(b.LinkTo, 3)) = "PAG" Then
             txtLink.Text = b.LinkTo
         End If
-        If UCase(Mid$(b.LinkTo, Len(b.LinkTo) - 2, 3)) = "EXE" Then
+        If UCase(Microsoft.VisualBasic.Right(b.LinkTo, 3)) = "EXE" Then
             txtLink.Text = b.LinkTo
         End If
-        If UCase(Mid$(b.LinkTo, Len(b.LinkTo) - 2, 3)) = "COM" Then
+        If UCase(Microsoft.VisualBasic.Right(b.LinkTo, 3)) = "COM" Then
             txtLink.Text = b.LinkTo
         End If
 
@@ -156,7 +157,6 @@ Public Class TabMenuSystem
         frmbl.SetKernelBranch(m_kernel, m_bedit)
         Dim f As Form = Application.OpenForms.Item(0)
         If frmbl.ShowDialog(f) = Windows.Forms.DialogResult.OK Then
-            m_kernel.PushUndoModifyObject(m_menusystem, False)
             UpdateMenuElement()
 
             RefreshLink(m_bedit)
@@ -197,6 +197,7 @@ Public Class TabMenuSystem
             m_kernel.ReflectSizeChange(m_menusystem.ObjectName)
             m_kernel.ForceSave = True
         End If
+        frmmt.Dispose()
     End Sub
 
     Private Sub butCustomize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCustomize.Click
@@ -242,10 +243,11 @@ Public Class TabMenuSystem
     Private Sub m_panel_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_panel.SizeChanged
         Try
             Dim mpos As Point
-            ' Keeps the user's scroll offset across the scrollbar readjustment.
+            ' Keeps the user's scroll offset across the scrollbar readjustment. It reads as negative
+            ' offsets and is set as positive ones.
             mpos = SplitContainer1.Panel1.AutoScrollPosition
             UcItemEditor1.ReajustScrollbars()
-            SplitContainer1.Panel1.AutoScrollPosition = mpos
+            SplitContainer1.Panel1.AutoScrollPosition = New Point(-mpos.X, -mpos.Y)
         Catch ex As Exception
 
         End Try

@@ -29,7 +29,7 @@ Public Class UCItemStyle
     Public Shared Function GetDeviceCaps(ByVal hDC As IntPtr, ByVal nIndex As Integer) As Integer
     End Function
     Public Declare Auto Function GetDC Lib "User32.dll" (ByVal hwnd As IntPtr) As Integer
-    Public Declare Auto Function ReleaseDC Lib "User32.dll" (ByVal hDC As IntPtr) As Integer
+    Public Declare Auto Function ReleaseDC Lib "User32.dll" (ByVal hwnd As IntPtr, ByVal hDC As IntPtr) As Integer
     ''' <summary>
     ''' GDI index for vertical logical pixels per inch, used for point and pixel conversions.
     ''' </summary>
@@ -227,7 +227,7 @@ Public Class UCItemStyle
         ' A screen DC is taken only to read the dpi and is released straight away.
         hdc = GetDC(Nothing)
         iFpix = GetDeviceCaps(hdc, LOGPIXELSY)
-        ReleaseDC(hdc)
+        ReleaseDC(IntPtr.Zero, hdc)
         ' Converts the stored GDI height to points: points = -lfHeight * 72 / dpi. For example,
         ' -16 at 96 dpi gives 12. A negative height is read as character height, so the sign is
         ' flipped. A fractional result goes into the text unrounded.
@@ -298,10 +298,10 @@ Public Class UCItemStyle
         If frmBackEnd.GetMaskCount > nMasks Then nMasks = frmBackEnd.GetMaskCount
 
         If nMasks <> 0 Then
-            UcLibColorCombo2.Visible = nMasks > 0
+            UcLibColorCombo1.Visible = nMasks > 0
             UcLibColorCombo2.Visible = nMasks > 1
         Else
-            UcLibColorCombo2.Visible = False
+            UcLibColorCombo1.Visible = False
             UcLibColorCombo2.Visible = False
         End If
 
@@ -349,6 +349,21 @@ Public Class UCItemStyle
         UCLibColorBorder.Couleur = usedStyle.borderColor
         txtBorderWidth.Text = usedStyle.borderWidth
     End Sub
+
+    ''' <summary>
+    ''' True when the fields that the commit converts to numbers hold numbers. Otherwise says so and
+    ''' puts the focus on the first that doesn't.
+    ''' </summary>
+    Public Function CheckNumbers() As Boolean
+        Return CheckNumber(cboFontSize) AndAlso CheckNumber(txtBorderWidth)
+    End Function
+
+    Friend Shared Function CheckNumber(ByVal field As Control) As Boolean
+        If IsNumeric(field.Text) Then Return True
+        MsgBox(strings.RES_MUST_SUPPLY_NUMBER, MsgBoxStyle.Exclamation, strings.RES_ERROR)
+        field.Focus()
+        Return False
+    End Function
 
     Public Sub CommitControlValues()
         'On commit toutes les valeurs
@@ -440,7 +455,6 @@ Public Class UCItemStyle
             frmBackEnd.GetMask(nIndex, strSource, strMask)
             m_style.AddMask(2, strMask, strSource)
         Next
-        frmBack.Dispose()
     End Sub
 
     Private Sub CommitBorderPanelValues()
@@ -459,10 +473,16 @@ Public Class UCItemStyle
         End If
 
         usedStyle.borderColor = UCLibColorBorder.Couleur
-        ' CInt throws on blank or non-numeric text. It rounds halves to even, so "2.5" becomes 2.
+        ' CInt throws on blank or non-numeric text, which CheckNumbers refuses first. It rounds
+        ' halves to even, so "2.5" becomes 2.
         usedStyle.borderWidth = CInt(txtBorderWidth.Text)
     End Sub
 
+
+    Private Sub UCItemStyle_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        ' The main image's mask editor serves every commit and mask edit until the control goes.
+        frmBack.Dispose()
+    End Sub
 
     Private Sub chkFontOverride_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkFontOverride.CheckedChanged
         ' Refills only when switching to inherit. Unchecking keeps the values currently shown,
@@ -492,11 +512,11 @@ Public Class UCItemStyle
         Dim iFpix As Integer
         hdc = GetDC(Nothing)
         iFpix = GetDeviceCaps(hdc, LOGPIXELSY)
-        ReleaseDC(hdc)
+        ReleaseDC(IntPtr.Zero, hdc)
 
         ' This is the reverse of the read in FillFontPanelValues: 12 pt at 96 dpi gives -16. The
-        ' size text is converted implicitly, so a blank or non-numeric entry throws here before
-        ' SetFont is reached.
+        ' size text is converted implicitly, so a blank or non-numeric entry, which CheckNumbers
+        ' refuses first, would throw here before SetFont is reached.
         lf.lfHeight = (-(cboFontSize.Text * iFpix) / 72)
 
         If chkBold.Checked Then

@@ -118,6 +118,12 @@ Friend Class strings
         End Get
     End Property
     
+    Friend Shared ReadOnly Property RES_MUST_SUPPLY_NUMBER() As String
+        Get
+            Return ResourceManager.GetString("RES_MUST_SUPPLY_NUMBER", resourceCulture)
+        End Get
+    End Property
+    
     Friend Shared ReadOnly Property RES_MUST_SUPPLY_ROOT_HEIGHT() As String
         Get
             Return ResourceManager.GetString("RES_MUST_SUPPLY_ROOT_HEIGHT", resourceCulture)

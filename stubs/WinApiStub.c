@@ -9,7 +9,7 @@
 
 int32_t GetDC(intptr_t hwnd) { return SCREEN_DC; }
 
-int32_t ReleaseDC(intptr_t hdc) { return 1; }
+int32_t ReleaseDC(intptr_t hwnd, intptr_t hdc) { return 1; }
 
 int32_t GetDeviceCaps(intptr_t hdc, int32_t index)
 {

@@ -103,6 +103,16 @@ Public Class LibraryTests
         Assert.AreEqual({"", LibraryPath("Lib\grey.lmt")}, {templates(0).Description, templates(0).Filename})
         Assert.AreEqual("Last", templates(1).Description)
         Assert.IsNull(templates(1).Thumb)
+
+        File.Delete(Path.Combine(m_lib, "default.lml"))
+        templates.Clear()
+        WhenShown(Of FormSelectMenu)(
+            Sub(s)
+                templates.AddRange(s.ListBox1.Items.Cast(Of FormSelectMenu.LibTemplate))
+                s.butCancel.PerformClick()
+            End Sub)
+        f.btnSelFromLib.PerformClick()
+        Assert.AreEqual({"", "Last"}, templates.Select(Function(t) t.Description).ToArray(), "a library without default.lml")
     End Sub
 
 End Class

@@ -75,6 +75,7 @@ Public Class MenuEditorTests
             {"page.pag#ANCHOR_top", Item("Anchor", "page.pag", "#ANCHOR_top")},
             {"other.txt", Item("Raw", "other.txt", "")},
             {"a.b", Item("Short", "a.b", "")},
+            {"ab", Item("Tiny", "ab", "")},
             {"", Item("Empty", "", "")}}
         cases("GADGET : Weather").branch.GadgetID = 7
         m.Items.AddRange(cases.Values)

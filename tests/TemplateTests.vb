@@ -136,6 +136,33 @@ Public Class TemplateTests
     End Sub
 
     <Test>
+    Public Sub OkRefusesANumberFieldThatHoldsNoNumberAndWritesNothing()
+        Dim k As CLMKernel = NewKernel()
+        Dim m As CLMMenuSystem = NewMenu(k)
+        LoadLibraryTemplate(m, "L0.N.lfHeight=-16")
+        Dim t As CLMMenuTemplate = TemplateOf(m)
+        Dim f As New FormMenuTemplate(t, k)
+        f.Show()
+        f.radVert.Checked = True
+        f.UCItemStyleTopNormal.cboFontSize.Text = "9"
+        For Each field As Control In {f.txtOffsetX, f.UCItemStyleTopRollover.txtBorderWidth}
+            Dim before As String = field.Text
+            field.Text = If(field Is f.txtOffsetX, "", "x")
+            Dim said As New List(Of String)
+            AnswerMessageBox(DialogResult.OK, said)
+            f.ButOK.PerformClick()
+            Assert.IsTrue(f.Visible, field.Name)
+            StringAssert.Contains(Strings.GetString("RES_MUST_SUPPLY_NUMBER"), said(0))
+            Assert.AreEqual(eOrientation.albPropertyOrientationHorizontal, t.orientation, field.Name)
+            Assert.AreEqual(-16, TopNormal(t).lfHeight, field.Name)
+            field.Text = before
+        Next
+        f.ButOK.PerformClick()
+        Assert.IsFalse(f.Visible)
+        Assert.AreEqual(-12, TopNormal(t).lfHeight)
+    End Sub
+
+    <Test>
     Public Sub TheItemStylesRules()
         Dim k As CLMKernel = NewKernel()
         Dim m As CLMMenuSystem = NewMenu(k)
@@ -148,6 +175,15 @@ Public Class TemplateTests
 
         Assert.AreEqual("(Composite Mask)", f.UCItemStyleTopNormal.txtBmpBack.Text)
         Assert.AreEqual("first.png", f.UCItemStyleTopNormal.txtBmpFirst.Text)
+        f.UCItemStyleTopNormal.CommitControlValues()
+        Dim masksShown As Integer = -1
+        WhenShown(Of LMWebCreatorKernelRes9.FormMaskAdmin)(
+            Sub(a)
+                masksShown = a.GetMaskCount()
+                a.ButCancel.PerformClick()
+            End Sub)
+        f.UCItemStyleTopNormal.butBackMask.PerformClick()
+        Assert.AreEqual(2, masksShown, "the mask editor opens after a commit")
         f.TabControl1.SelectedTab = f.TabPage3
         f.UCItemStyleSubNormal.butBackDelete.PerformClick()
         Assert.AreEqual("", f.UCItemStyleSubNormal.txtBmpFirst.Text & f.UCItemStyleSubNormal.txtBmpLast.Text)
