@@ -25,17 +25,17 @@ Public Class TabMenuSystem
         System.Threading.Thread.CurrentThread.CurrentUICulture() = New System.Globalization.CultureInfo(lang)
         InitializeComponent()
 
-        Dim temp() As String
+        Dim langParts() As String
         menusystem.GetKernel(m_kernel)
         m_panel = SplitContainer1.Panel1
         ' lang setzen
         SetMenuSystem(menusystem)
 
-        ' The language tag must contain a hyphen, such as "de-DE"; without one, temp(1) is out of
-        ' range and the constructor throws.
-        temp = lang.Split("-")
-        Me.lang = temp(0)
-        Me.slang = temp(1)
+        ' The language tag must contain a hyphen, such as "de-DE"; without one, langParts(1) is out
+        ' of range and the constructor throws.
+        langParts = lang.Split("-")
+        Me.lang = langParts(0)
+        Me.slang = langParts(1)
 
         VBHelpers.LMInitControls(Me.Controls, m_kernel)
         ' Runs the size handler once at startup so the scrollbars fit before any resize happens;
@@ -87,8 +87,8 @@ Public Class TabMenuSystem
 
         Dim s As String
         Dim i As Integer
-        Dim tlinks() As String
-        Dim tlinksint() As Integer
+        Dim gtitles() As String
+        Dim gid() As Integer
 
         Dim MyGadgetName As String
         txtLink.Text = ""
@@ -122,14 +122,14 @@ Public Class TabMenuSystem
         ' Shows the gadget's name looked up by ID. If no ID matches, the name stays empty and the
         ' text ends in "GADGET : ".
         If UCase(Mid$(b.LinkTo, 1, 6)) = "GADGET" And b.GadgetID > 0 Then
-            m_kernel.GetListGadget(tlinksint, tlinks)
-            For i = 0 To UBound(tlinksint)
+            m_kernel.GetListGadget(gid, gtitles)
+            For i = 0 To UBound(gid)
 
-                If tlinksint(i) = b.GadgetID Then
-                    MyGadgetName = tlinks(i)
+                If gid(i) = b.GadgetID Then
+                    MyGadgetName = gtitles(i)
                 End If
             Next
-            txtLink.Text = "GADGET" & " " & ":" & " " & MyGadgetName
+            txtLink.Text = "GADGET : " & MyGadgetName
         End If
 
         s = b.LinkTo
@@ -171,28 +171,28 @@ Public Class TabMenuSystem
         Dim f As Form = Application.OpenForms.Item(0)
         frmmt.ShowDialog(f)
         If frmmt.DialogResult = System.Windows.Forms.DialogResult.OK Then
-            Dim p As String
+            Dim folder As String
             ' A template outside the scene path is saved as a new file, so the source template is
             ' never overwritten. The new file takes the first free CustomMenuNNN.LMT name; if 001
             ' and 002 exist, 003 is used.
             If Not m_template.TemplateFilename.Contains(m_kernel.ScnPath) Then
-                p = m_kernel.ScnPath & "MenuTemplates\"
-                System.IO.Directory.CreateDirectory(p)
-                Dim fno As Integer = 1
-                Dim ss As String = ""
+                folder = m_kernel.ScnPath & "MenuTemplates\"
+                System.IO.Directory.CreateDirectory(folder)
+                Dim num As Integer = 1
+                Dim fname As String = ""
                 Do
-                    ss = p & "CustomMenu" & Format(fno, "000") & ".LMT"
+                    fname = folder & "CustomMenu" & Format(num, "000") & ".LMT"
                     ' The counter goes up after the name is built, and the loop stops on the first
                     ' name that does not exist.
-                    fno = fno + 1
-                Loop Until Not IO.File.Exists(ss)
-                m_template.TemplateFilename = ss
+                    num = num + 1
+                Loop Until Not IO.File.Exists(fname)
+                m_template.TemplateFilename = fname
                 m_template.TemplateName = m_ResMan.GetString("RES_CUSTOM_STYLE")
             End If
-            Dim frno As Integer
-            m_kernel.GetObjectWrapped(frno)
+            Dim clang As Integer
+            m_kernel.GetObjectWrapped(clang)
 
-            m_template.SaveToDisk(frno)
+            m_template.SaveToDisk(clang)
             txtTemplate.Text = m_ResMan.GetString("RES_CUSTOM_STYLE")
             m_kernel.ReflectSizeChange(m_menusystem.ObjectName)
             m_kernel.ForceSave = True
@@ -231,7 +231,7 @@ Public Class TabMenuSystem
 
     End Sub
 
-    Private Sub FormMenuSystem2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub TabMenuSystem_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
 
             Case Keys.F5
