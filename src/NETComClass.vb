@@ -32,9 +32,6 @@ Public Class NETComClass
     ' Ne sert pas
     Public Sub New()
         MyBase.New()
-
-        Dim _resourceLMWebMenuSystemWrapper As New System.Resources.ResourceManager(GetType(FormMenuSystem2))
-
     End Sub
 
 #End Region
@@ -171,11 +168,7 @@ True)
 #Region "method AddProp"
 
     Private Sub AddProp(globalizedProps As System.ComponentModel.PropertyDescriptorCollection, baseProps As System.ComponentModel.PropertyDescriptorCollection)
-        Dim sKey As String
-
         For Each pd As PropertyDescriptor In baseProps
-            sKey = pd.Name
-
             ' Every descriptor gets the menu system so IsReadOnly can inspect it. m_object must
             ' already hold a CLMMenuSystem when the grid first asks for properties, or the cast
             ' fails.

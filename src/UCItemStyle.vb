@@ -284,12 +284,6 @@ Public Class UCItemStyle
 
     Private Sub CheckControlContext()
 
-        Dim usedStyle As LMHypMenuSystemWRP9.CLMItemSubStyle
-        usedStyle = m_style
-        If chkFontOverride.Checked And Not m_styleRef Is Nothing Then
-            usedStyle = m_styleRef
-        End If
-
         Dim nMasks As Integer
 
         'Mask gestion
@@ -465,17 +459,14 @@ Public Class UCItemStyle
             m_style.useBorder = True
         End If
 
-        Dim usedStyle As LMHypMenuSystemWRP9.CLMItemSubStyle
-        usedStyle = m_style
-
         If chkBorderOverride.Checked And ShowUseNormalCheck Then
             Exit Sub
         End If
 
-        usedStyle.borderColor = UCLibColorBorder.Couleur
+        m_style.borderColor = UCLibColorBorder.Couleur
         ' CInt throws on blank or non-numeric text, which CheckNumbers refuses first. It rounds
         ' halves to even, so "2.5" becomes 2.
-        usedStyle.borderWidth = CInt(txtBorderWidth.Text)
+        m_style.borderWidth = CInt(txtBorderWidth.Text)
     End Sub
 
 
