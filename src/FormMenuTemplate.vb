@@ -37,7 +37,7 @@ Public Class FormMenuTemplate
 
         'Général
         'Orientation
-        If m_template.orientation = 0 Then
+        If m_template.orientation = eOrientation.albPropertyOrientationHorizontal Then
             radHorz.Checked = True
         Else
             radVert.Checked = True

@@ -295,8 +295,7 @@ Public Class FormSelectMenu
             End If
         End If
 
-        ' 0 is FormStartPosition.Manual, so the saved X and Y are used on the next load.
-        myKey.SetValue("StartPosition", 0) 'position manual to permit loading
+        myKey.SetValue("StartPosition", CInt(FormStartPosition.Manual)) 'position manual to permit loading
         myKey.SetValue("WindowState", CInt(Me.WindowState))
         ' Bounds are kept only in the normal state, so a maximized size never overwrites them.
         If WindowState = FormWindowState.Normal Then
