@@ -255,7 +255,8 @@ Public Class TabMenuSystem
 
 
     Private Sub UcItemEditor1_NeedsRefresh() Handles UcItemEditor1.NeedsRefresh
-        UpdateMenuElement()
+        ' SelectionChanged, raised just before, has already recorded the undo step.
+        UcItemEditor1.CommitItemsToMenuSystem()
         m_kernel.ReflectSizeChange(m_menusystem.ObjectName)
     End Sub
 

@@ -115,8 +115,10 @@ Public Class MenuEditorTests
         Assert.AreEqual(4, m.Items.Count)
 
         Dim said As New List(Of String)
+        k.Calls.Clear()
         AnswerMessageBox(DialogResult.Yes, said)
         PressKey(tab.UcItemEditor1.tvItems, Keys.Delete)
+        Assert.AreEqual({"PushUndoModifyObject:MenuSystem1", "ReflectSizeChange:MenuSystem1"}, k.Calls.ToArray(), "one undo step a deletion")
         StringAssert.Contains(Strings.GetString("RES_DELETE_ITEMS_CONFIRM"), said(0))
         Assert.AreEqual({"Home", "Contact", ""}, m.Items.Select(Function(i) i.caption).ToArray())
         Assert.IsNull(FindNode(tab.UcItemEditor1.tvItems.Nodes, "Games", Nothing))
